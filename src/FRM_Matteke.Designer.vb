@@ -38,6 +38,7 @@ Partial Class FRM_Matteke
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1264, 553)
         Me.Controls.Add(Me.Uo_gameplay1)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)

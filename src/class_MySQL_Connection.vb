@@ -65,7 +65,7 @@ Public Class class_MySQL_Connection
 
             ' Timeouts are in seconds: 60 to establish the connection and a 30 second keepalive.
             ' With pooling on, the six connections opened from this string share one pool.
-            class_MySQL_Connection.connection_string_RW = "Database=" & class_MySQL_Connection.f_mysqldb & ";Data Source=" & class_MySQL_Connection.f_mysqlhost & ";User Id=" & f_mysql_RW_user & ";Password=" & class_MySQL_Connection.ct_mysql_RW_PW &
+            class_MySQL_Connection.connection_string_RW = "Database=" & class_MySQL_Connection.f_mysqldb & ";Data Source=" & class_MySQL_Connection.f_mysqlhost & ";Port=" & l_mysqldb_port & ";User Id=" & f_mysql_RW_user & ";Password=" & class_MySQL_Connection.ct_mysql_RW_PW &
                                                           ";Connection Timeout=60;Keepalive=30;Pooling=True" & l_compression_string
 
             ' The result decides whether the application counts as connected; connection_string_RW

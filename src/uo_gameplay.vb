@@ -104,6 +104,7 @@ Public Class uo_gameplay
             End If
 
             If l_tafel_plakt <> tmp_tafel_plakt Then
+                Uo_identiteit1.Uo_heartbeat1.Uo_mijn_hand1.b_tafel_plakt = tmp_tafel_plakt = 1
                 l_tafel_plakt = tmp_tafel_plakt
             End If
 
@@ -124,6 +125,8 @@ Public Class uo_gameplay
     End Sub
 
     Public Sub icon_centen_aangepast(ByVal id_icon_centen As Long)
+        ' As the dirty mat: any nonzero id shows the cent icon.
+        Uo_identiteit1.Uo_heartbeat1.Uo_mijn_hand1.PictureBox14.Visible = id_icon_centen <> 0
     End Sub
 
     Public Sub auto_afrik_changed(ByVal i_auto_afrik As Boolean)
@@ -174,6 +177,7 @@ Public Class uo_gameplay
         Else
             naam_is = ""
         End If
+        FRM_Matteke.Text = FRM_Matteke.titel_text & " - " & p_naam_speler & naam_is
 
     End Sub
 

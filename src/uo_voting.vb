@@ -33,7 +33,16 @@ Public Class uo_voting
         lb_uitkomen.Visible = False
     End Sub
 
+    ''' <summary>
+    ''' Shows the start buttons and their label, which reset_ALL_buttons hides again.
+    ''' </summary>
     Public Sub show_START_buttons_start()
+        rb_start_player_A.Visible = True
+        rb_start_player_B.Visible = True
+        rb_start_player_C.Visible = True
+        rb_start_player_D.Visible = True
+
+        lb_uitkomen.Visible = True
     End Sub
 
     ''' <summary>
