@@ -84,7 +84,10 @@ Public Class uo_identiteit
                 End If
                 If cb_spel_dummy_aanwezig Then
                     If cb_spel.SelectedIndex <> 0 Then
+                        ' Mono raises SelectedIndexChanged for the dummy while removing it.
+                        cb_spel_is_initialising = True
                         cb_spel.Items.RemoveAt(0)
+                        cb_spel_is_initialising = False
                         cb_spel_dummy_aanwezig = False
                     End If
                 End If
@@ -158,7 +161,10 @@ Public Class uo_identiteit
                 End If
                 If cb_speler_dummy_aanwezig Then
                     If cb_speler.SelectedIndex <> 0 Then
+                        ' Mono raises SelectedIndexChanged for the dummy while removing it.
+                        cb_speler_is_initialising = True
                         cb_speler.Items.RemoveAt(0)
+                        cb_speler_is_initialising = False
                         cb_speler_dummy_aanwezig = False
                     End If
                 End If
