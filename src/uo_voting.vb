@@ -1,4 +1,9 @@
 Public Class uo_voting
+    ''' <summary>
+    ''' Mono's RadioButton turns Checked over before Click, AutoCheck off or not; the click handlers
+    ''' turn it back first, so that they read the choice from before the click.
+    ''' </summary>
+    Private ReadOnly b_mono_draait_om As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
     ''' <summary>
     ''' Raised with the player_id stored in the clicked button's Tag, or with 0 when the choice is
@@ -80,6 +85,7 @@ Public Class uo_voting
     ''' other three by hand. Without that, the four would not act as one group.
     ''' </summary>
     Private Sub rb_slag_player_A_Click(sender As Object, e As EventArgs) Handles rb_slag_player_A.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_slag_player_B.Checked = False
@@ -97,6 +103,7 @@ Public Class uo_voting
     End Sub
 
     Private Sub rb_slag_player_B_Click(sender As Object, e As EventArgs) Handles rb_slag_player_B.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_slag_player_A.Checked = False
@@ -111,6 +118,7 @@ Public Class uo_voting
     End Sub
 
     Private Sub rb_slag_player_C_Click(sender As Object, e As EventArgs) Handles rb_slag_player_C.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_slag_player_A.Checked = False
@@ -125,6 +133,7 @@ Public Class uo_voting
     End Sub
 
     Private Sub rb_slag_player_D_Click(sender As Object, e As EventArgs) Handles rb_slag_player_D.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_slag_player_A.Checked = False
@@ -143,6 +152,7 @@ Public Class uo_voting
     ''' slag choice in place.
     ''' </summary>
     Private Sub rb_start_player_A_Click(sender As Object, e As EventArgs) Handles rb_start_player_A.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_start_player_B.Checked = False
@@ -156,6 +166,7 @@ Public Class uo_voting
     End Sub
 
     Private Sub rb_start_player_B_Click(sender As Object, e As EventArgs) Handles rb_start_player_B.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_start_player_A.Checked = False
@@ -169,6 +180,7 @@ Public Class uo_voting
     End Sub
 
     Private Sub rb_start_player_C_Click(sender As Object, e As EventArgs) Handles rb_start_player_C.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_start_player_A.Checked = False
@@ -182,6 +194,7 @@ Public Class uo_voting
     End Sub
 
     Private Sub rb_start_player_D_Click(sender As Object, e As EventArgs) Handles rb_start_player_D.Click
+        If b_mono_draait_om Then sender.checked = Not sender.checked
         If sender.checked = False Then
             sender.checked = True
             rb_start_player_A.Checked = False
