@@ -8,4 +8,4 @@ if ! mariadb-admin ping --silent 2>/dev/null; then
 fi
 mariadb < db/kaartavond.sql
 dotnet build src/spellekesavond.vbproj -v q -nologo
-MONO_IOMAP=all exec mono src/bin/Debug/net48/spellekesavond.exe
+FONTCONFIG_FILE="$PWD/fonts.conf" MONO_IOMAP=all exec mono src/bin/Debug/net48/spellekesavond.exe
