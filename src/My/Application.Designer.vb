@@ -17,6 +17,16 @@ Namespace My
             Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
         End Sub
 
+        ''' <summary>
+        ''' GDI+ text: under Mono the other text renderer draws no text in a bordered label, such as
+        ''' the players' names on the mat.
+        ''' </summary>
+        Protected Shared Shadows ReadOnly Property UseCompatibleTextRendering() As Boolean
+            Get
+                Return True
+            End Get
+        End Property
+
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.spellekesavond.FRM_Matteke
