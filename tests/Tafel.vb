@@ -77,6 +77,9 @@ Public Class Tafel
                  Assert.Equal(kaarten_van(groep, ids(1)), {hand.pb_kaart1, hand.pb_kaart2, hand.pb_kaart3, hand.pb_kaart4, hand.pb_kaart5, hand.pb_kaart6, hand.pb_kaart7,
                               hand.pb_kaart8, hand.pb_kaart9, hand.pb_kaart10, hand.pb_kaart11, hand.pb_kaart12, hand.pb_kaart13}.Select(Function(p) CInt(p.Tag.Nummer)))
                  Assert.False(hand.l_ben_ik_aan_zet)
+                 ' A seated player's double-click on a name looks at nothing.
+                 dubbelklik(mat.lb_player_A)
+                 Assert.Equal(0L, waarde("SELECT SUM(pisser1_kaarten_gezien + pisser2_kaarten_gezien) FROM players WHERE fk_game_party = @g", "@g", groep))
                  ' A plays a card: it shows at A's place, the trump goes, and the turn is mine.
                  Dim kaart As Integer = kaarten_van(groep, ids(0))(0)
                  functies.leg_kaart_op_tafel(groep, waarde("SELECT id_spel FROM game_party WHERE id_game_party = @g", "@g", groep), kaart)
@@ -101,10 +104,15 @@ Public Class Tafel
                  Assert.Equal(kaart, CInt(mat.kaart_op_tafel_player_A.Tag))
                  Assert.Equal(ids(1), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
                  wacht(Function() CInt(hand.pb_kaart3.Tag.val1) = 0)
+                 functies.leg_kaart_op_tafel(groep, hand.l_id_spel, kaarten_van(groep, ids(1))(0))
+                 Assert.Equal(ids(2), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
                  ' Taken back: in my hand again and my turn.
                  dubbelklik(hand.pb_kaart3)
                  wacht(Function() Not mat.kaart_op_tafel_player_A.Visible And hand.l_ben_ik_aan_zet)
                  Assert.Equal(1L, CLng(hand.pb_kaart3.Tag.val1))
+                 ' Played again, the turn passes over B, who has a card on the table, to C.
+                 dubbelklik(hand.pb_kaart3)
+                 Assert.Equal(ids(2), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
              End Sub)
     End Sub
 
