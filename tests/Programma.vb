@@ -128,6 +128,13 @@ Public Module Programma
         End Using
     End Function
 
+    ''' <summary>
+    ''' The player who has the turn in the group (0 for nobody).
+    ''' </summary>
+    Public Function aan_zet(ByVal groep As Integer) As Long
+        Return waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep)
+    End Function
+
     Public Sub uitvoeren(ByVal sql As String, ParamArray waarden() As Object)
         Using verbinding As MySqlConnection = db()
             functies.sql_tabel(verbinding, sql, waarden)

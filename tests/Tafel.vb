@@ -102,17 +102,17 @@ Public Class Tafel
                  dubbelklik(hand.pb_kaart3)
                  wacht(Function() mat.kaart_op_tafel_player_A.Visible)
                  Assert.Equal(kaart, CInt(mat.kaart_op_tafel_player_A.Tag))
-                 Assert.Equal(ids(1), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(ids(1), aan_zet(groep))
                  wacht(Function() CInt(hand.pb_kaart3.Tag.val1) = 0)
                  functies.leg_kaart_op_tafel(groep, hand.l_id_spel, kaarten_van(groep, ids(1))(0))
-                 Assert.Equal(ids(2), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(ids(2), aan_zet(groep))
                  ' Taken back: in my hand again and my turn.
                  dubbelklik(hand.pb_kaart3)
                  wacht(Function() Not mat.kaart_op_tafel_player_A.Visible And hand.l_ben_ik_aan_zet)
                  Assert.Equal(1L, CLng(hand.pb_kaart3.Tag.val1))
                  ' Played again, the turn passes over B, who has a card on the table, to C.
                  dubbelklik(hand.pb_kaart3)
-                 Assert.Equal(ids(2), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(ids(2), aan_zet(groep))
              End Sub)
     End Sub
 
@@ -177,7 +177,7 @@ Public Class Tafel
                  For i As Integer = 0 To 3
                      functies.leg_kaart_op_tafel(groep, spel, kaarten_van(groep, ids(i))(0))
                  Next
-                 Assert.Equal(0L, waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(0L, aan_zet(groep))
                  wacht(Function() mat.kaart_op_tafel_player_D.Visible And stemmen.rb_slag_player_C.Text = "P3")
                  ' Two others already voted C, one voted B: no trick yet.
                  uitvoeren("UPDATE players SET vote_slag = IF(volgorde = 4, @b, @c) WHERE fk_game_party = @g AND volgorde > 1", "@b", ids(1), "@c", ids(2), "@g", groep)
@@ -189,7 +189,7 @@ Public Class Tafel
                  stemmen.rb_slag_player_C.PerformClick()
                  stemmen.rb_slag_player_C.PerformClick()
                  wacht(Function() mat.lb_slagen_player_C.Text = "1 slag" And Not mat.kaart_op_tafel_player_A.Visible)
-                 Assert.Equal(ids(2), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(ids(2), aan_zet(groep))
                  Assert.Equal(48L, waarde("SELECT COUNT(*) FROM game_party_deck WHERE fk_game_party = @g AND nog_in_hand = 1", "@g", groep))
                  Assert.False(stemmen.rb_slag_player_C.Checked Or stemmen.lb_uitkomen.Visible)
                  ' All four name D to lead.
@@ -215,7 +215,7 @@ Public Class Tafel
                  Assert.False(rijen(4).cb_user_huidig_spel.Checked)
                  GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(rijen(2).rb_moet_uitkomen, {New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)})
                  wacht(Function() rijen(2).rb_moet_uitkomen.Checked And Not rijen(0).rb_moet_uitkomen.Checked)
-                 Assert.Equal(ids(2), waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(ids(2), aan_zet(groep))
              End Sub)
     End Sub
 
@@ -231,7 +231,7 @@ Public Class Tafel
                  Assert.Equal(15L, waarde("SELECT SUM(volgorde) FROM players WHERE fk_game_party = @g", "@g", groep))
                  Assert.Equal(52L, waarde("SELECT COUNT(DISTINCT plaats) FROM game_party_deck WHERE fk_game_party = @g", "@g", groep))
                  Dim speler_a As Long = waarde("SELECT id_players FROM players WHERE fk_game_party = @g AND volgorde = 1", "@g", groep)
-                 Assert.Equal(speler_a, waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(speler_a, aan_zet(groep))
                  ' Afpakken 5: the top five cards go to the bottom.
                  Dim bovenste As Long = waarde("SELECT fk_kaart FROM game_party_deck WHERE fk_game_party = @g AND plaats = 1", "@g", groep)
                  Dim vijfde As Long = waarde("SELECT fk_kaart FROM game_party_deck WHERE fk_game_party = @g AND plaats = 5", "@g", groep)
@@ -249,7 +249,7 @@ Public Class Tafel
                  Assert.Equal(vijfde, waarde("SELECT fk_afrik FROM game_party WHERE id_game_party = @g AND afrik_open = 0", "@g", groep))
                  Assert.Equal(4L, waarde("SELECT volgorde FROM players p JOIN game_party_deck d ON d.fk_player = p.id_players WHERE d.fk_game_party = @g AND d.plaats = 52", "@g", groep))
                  Assert.Equal(0L, waarde("SELECT SUM(slagen + vote_slag + kaarten_op_tafel + pisser2_kaarten_gezien) FROM players WHERE fk_game_party = @g", "@g", groep))
-                 Assert.Equal(speler_a, waarde("SELECT fk_aan_zet FROM game_party WHERE id_game_party = @g", "@g", groep))
+                 Assert.Equal(speler_a, aan_zet(groep))
              End Sub)
     End Sub
 
