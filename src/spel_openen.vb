@@ -40,7 +40,7 @@ Public Class spel_openen
     ''' the trump, face down. Tricks, votes, open hands and looks are cleared and A leads.
     ''' </summary>
     Private Sub bt_delen_Click(sender As Object, e As EventArgs) Handles bt_delen.Click
-        sql_uitvoeren("UPDATE game_party SET id_spel = id_spel + 1, afrik_open = 0, fk_afrik = (SELECT fk_kaart FROM game_party_deck WHERE fk_game_party = @party AND plaats = 52) WHERE id_game_party = @party",
+        sql_uitvoeren("UPDATE game_party SET id_spel = id_spel + 1, afrik_open = 0, fk_afrik = IFNULL((SELECT fk_kaart FROM game_party_deck WHERE fk_game_party = @party AND plaats = 52), 0) WHERE id_game_party = @party",
                       "@party", p_game_party)
         sql_uitvoeren("UPDATE game_party_deck d JOIN game_party g ON g.id_game_party = d.fk_game_party JOIN players p ON p.fk_game_party = d.fk_game_party AND p.volgorde = MOD(d.plaats - 1, 4) + 1 " _
                       & "SET d.id_spel = g.id_spel, d.fk_player = p.id_players, d.nog_in_hand = 1, d.op_tafel = 0 WHERE d.fk_game_party = @party", "@party", p_game_party)

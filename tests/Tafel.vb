@@ -227,6 +227,11 @@ Public Class Tafel
                  Dim frm As FRM_Matteke = open_tafel(groep, ids(0))
                  Dim openen As spel_openen = frm.Uo_gameplay1.Uo_identiteit1.Uo_heartbeat1.Spel_openen1
                  wacht(Function() openen.p_game_party = groep)
+                 ' Delen before there is a deck stores no trump, and the heartbeat reads the empty deal.
+                 openen.bt_delen.PerformClick()
+                 Assert.Equal(0L, waarde("SELECT fk_afrik FROM game_party WHERE id_game_party = @g AND id_spel = 1", "@g", groep))
+                 wacht(Function() frm.Uo_gameplay1.Uo_identiteit1.Uo_heartbeat1.Uo_mijn_hand1.l_id_spel = 1)
+                 Assert.True(frm.Visible And frm.Uo_gameplay1.Uo_matteke1.Visible)
                  openen.bt_bepaal_volgorde.PerformClick()
                  Assert.Equal(15L, waarde("SELECT SUM(volgorde) FROM players WHERE fk_game_party = @g", "@g", groep))
                  Assert.Equal(52L, waarde("SELECT COUNT(DISTINCT plaats) FROM game_party_deck WHERE fk_game_party = @g", "@g", groep))
