@@ -21,9 +21,10 @@ Public Class spel_openen
     End Sub
 
     ''' <summary>
-    ''' The button shows how many cards Afpakken lifts.
+    ''' The button shows how many cards Afpakken lifts, however the slider moved: Mono raises no Scroll
+    ''' for a click on the track or an arrow key.
     ''' </summary>
-    Private Sub trackbar_afpakken_Scroll(sender As Object, e As EventArgs) Handles trackbar_afpakken.Scroll
+    Private Sub trackbar_afpakken_Scroll(sender As Object, e As EventArgs) Handles trackbar_afpakken.Scroll, trackbar_afpakken.ValueChanged
         bt_afpakken.Text = "Afpakken " & trackbar_afpakken.Value
     End Sub
 

@@ -242,6 +242,7 @@ Public Class Tafel
                  Dim vijfde As Long = waarde("SELECT fk_kaart FROM game_party_deck WHERE fk_game_party = @g AND plaats = 5", "@g", groep)
                  Dim zesde As Long = waarde("SELECT fk_kaart FROM game_party_deck WHERE fk_game_party = @g AND plaats = 6", "@g", groep)
                  openen.trackbar_afpakken.Value = 5
+                 Assert.Equal("Afpakken 5", openen.bt_afpakken.Text)
                  openen.bt_afpakken.PerformClick()
                  Assert.Equal(48L, waarde("SELECT plaats FROM game_party_deck WHERE fk_game_party = @g AND fk_kaart = @k", "@g", groep, "@k", bovenste))
                  Assert.Equal(1L, waarde("SELECT plaats FROM game_party_deck WHERE fk_game_party = @g AND fk_kaart = @k", "@g", groep, "@k", zesde))
