@@ -84,9 +84,10 @@ Public Class uo_identiteit
                 End If
                 If cb_spel_dummy_aanwezig Then
                     If cb_spel.SelectedIndex <> 0 Then
-                        ' Mono raises SelectedIndexChanged for the dummy while removing it.
+                        ' Mono raises SelectedIndexChanged for the dummy while removing it, and then shows the wrong entry.
                         cb_spel_is_initialising = True
                         cb_spel.Items.RemoveAt(0)
+                        cb_spel.Text = p_spel_naam
                         cb_spel_is_initialising = False
                         cb_spel_dummy_aanwezig = False
                     End If

@@ -38,13 +38,18 @@ Public Class Tafel
 
     <Fact>
     Public Sub J3_J4_groep_en_speler_kiezen_opent_de_tafel()
-        Dim groep As Integer
+        Dim groep, andere As Integer
         Dim ids() As Integer = maak_groep(2, groep)
+        maak_groep(1, andere)
         OpUI(Sub()
                  Dim frm As FRM_Matteke = start()
                  With frm.Uo_gameplay1.Uo_identiteit1
                      .txt_hostname.Text = "127.0.0.1"
                      .bt_connect.PerformClick()
+                     ' The box keeps the chosen group once its dummy entry is gone, so another can be chosen.
+                     kies(.cb_spel, andere)
+                     Assert.Equal(CType(.cb_spel.SelectedItem, list_storeid).Naam, .cb_spel.Text)
+                     Assert.Equal(2, .cb_speler.Items.Count)
                      kies(.cb_spel, groep)
                      Assert.Equal({"Maak selectie...", "P1", "P2"}, .cb_speler.Items.Cast(Of list_storeid).Select(Function(i) i.Naam))
                      kies(.cb_speler, ids(0))
