@@ -142,11 +142,17 @@ Public Module Programma
     End Sub
 
     ''' <summary>
+    ''' The groups that the tests made; each test removes them, with their players and decks, when it ends.
+    ''' </summary>
+    Public ReadOnly gemaakte_groepen As New List(Of Integer)
+
+    ''' <summary>
     ''' A group with players P1, P2, ... (the first a moderator), not yet seated; returns their ids.
     ''' </summary>
     Public Function maak_groep(ByVal aantal As Integer, ByRef groep As Integer) As Integer()
         uitvoeren("INSERT INTO game_party (naam_game_party) VALUES (@naam)", "@naam", "groep " & Guid.NewGuid().ToString("N"))
         groep = CInt(waarde("SELECT MAX(id_game_party) FROM game_party"))
+        gemaakte_groepen.Add(groep)
         Dim ids(aantal - 1) As Integer
         For i As Integer = 0 To aantal - 1
             uitvoeren("INSERT INTO players (player_naam, is_mod, fk_game_party) VALUES (@naam, @mod, @groep)", "@naam", "P" & (i + 1), "@mod", If(i = 0, 1, 0), "@groep", groep)

@@ -2,6 +2,14 @@ Imports spellekesavond
 
 ' The jobs of the card table, each as a player does it, through the program's own window.
 Public Class Tafel
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each groep As Integer In gemaakte_groepen
+            uitvoeren("DELETE g, p, d FROM game_party g LEFT JOIN players p ON p.fk_game_party = g.id_game_party LEFT JOIN game_party_deck d ON d.fk_game_party = g.id_game_party WHERE g.id_game_party = @g", "@g", groep)
+        Next
+        gemaakte_groepen.Clear()
+    End Sub
 
     <Fact>
     Public Sub J1_start_toont_venster_plaatje_en_serverpaneel()
