@@ -65,7 +65,7 @@ Partial Class spel_openen
         '
         Me.bt_afpakken.Location = New System.Drawing.Point(13, 217)
         Me.bt_afpakken.Name = "bt_afpakken"
-        Me.bt_afpakken.Size = New System.Drawing.Size(66, 28)
+        Me.bt_afpakken.Size = New System.Drawing.Size(80, 28)
         Me.bt_afpakken.TabIndex = 3
         Me.bt_afpakken.Text = "Afpakken"
         Me.bt_afpakken.UseVisualStyleBackColor = True

@@ -21,8 +21,7 @@ Public Class spel_openen
     End Sub
 
     ''' <summary>
-    ''' The button shows how many cards Afpakken lifts, however the slider moved: Mono raises no Scroll
-    ''' for a click on the track or an arrow key.
+    ''' The button shows how many cards Afpakken lifts, whenever the slider's value changes.
     ''' </summary>
     Private Sub trackbar_afpakken_Scroll(sender As Object, e As EventArgs) Handles trackbar_afpakken.Scroll, trackbar_afpakken.ValueChanged
         bt_afpakken.Text = "Afpakken " & trackbar_afpakken.Value
