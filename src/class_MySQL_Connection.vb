@@ -27,8 +27,8 @@ Public Class class_MySQL_Connection
     Public Shared f_mysqldb_port As Integer = 3306
     Public Shared f_mysqlhost As String = "192.168.17.103"
     Public Shared f_mysqldb As String = "kaartavond"
-    Private Shared f_mysql_RW_user As String = "kaartavond"
-    Public Shared ct_mysql_RW_PW As String = "YOUR_DB_PASSWORD"
+    Private Shared f_mysql_RW_user As String = System.Configuration.ConfigurationManager.AppSettings("mysql_RW_user")
+    Public Shared ct_mysql_RW_PW As String = System.Configuration.ConfigurationManager.AppSettings("mysql_RW_PW")
 
 
     ''' <summary>
