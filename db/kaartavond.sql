@@ -36,6 +36,9 @@ CREATE TABLE IF NOT EXISTS players (
   vote_slag INT NOT NULL DEFAULT 0,
   vote_uitkomen INT NOT NULL DEFAULT 0
 );
+-- SHA2 of the player's password; a player given none has the empty password. Added apart, so
+-- that a database made before it gets it too.
+ALTER TABLE players ADD COLUMN IF NOT EXISTS paswoord CHAR(64) NOT NULL DEFAULT (SHA2('', 256));
 
 -- The 52 cards, named as the card pictures.
 CREATE TABLE IF NOT EXISTS kaarten (

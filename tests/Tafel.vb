@@ -60,6 +60,15 @@ Public Class Tafel
                      Assert.Equal(2, .cb_speler.Items.Count)
                      kies(.cb_spel, groep)
                      Assert.Equal({"Maak selectie...", "P1", "P2"}, .cb_speler.Items.Cast(Of list_storeid).Select(Function(i) i.Naam))
+                     ' A wrong password keeps the table closed; the right one opens it.
+                     uitvoeren("UPDATE players SET paswoord = SHA2('geheim', 256) WHERE id_players = @id", "@id", ids(0))
+                     .txt_paswoord.Text = "fout"
+                     antwoord("OK")
+                     kies(.cb_speler, ids(0))
+                     Assert.Equal(0, .cb_speler.SelectedIndex)
+                     Assert.True(.gb_spel_gebruiker.Visible)
+                     Assert.False(.Uo_heartbeat1.Timer1.Enabled)
+                     .txt_paswoord.Text = "geheim"
                      kies(.cb_speler, ids(0))
                      wacht(Function() frm.Uo_gameplay1.Uo_matteke1.Visible)
                      Assert.False(frm.Uo_gameplay1.pb_no_matteke_yet.Visible)
