@@ -118,8 +118,10 @@ Public Class uo_gameplay
             End If
 
         Catch ex As Exception
-            ' The error is only written to the console. Caches updated before the error keep their
-            ' new values, and the rest are compared again on the next poll.
+            ' The reader is closed, so the shared connection can read again; the error is only
+            ' written to the console. Caches updated before the error keep their new values, and
+            ' the rest are compared again on the next poll.
+            If dataset_readers IsNot Nothing Then dataset_readers.Close()
             Console.WriteLine(Me.Name & " " & ex.Message)
         End Try
     End Sub

@@ -71,7 +71,7 @@ Partial Class uo_identiteit
         'nud_poort
         '
         Me.nud_poort.Location = New System.Drawing.Point(92, 42)
-        Me.nud_poort.Maximum = New Decimal(New Integer() {65565, 0, 0, 0})
+        Me.nud_poort.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
         Me.nud_poort.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.nud_poort.Name = "nud_poort"
         Me.nud_poort.Size = New System.Drawing.Size(68, 20)

@@ -52,12 +52,13 @@ Public Class uo_identiteit
             Do While mySqlReader.Read
                 Dim l_id As Long = If(IsDBNull(mySqlReader(0)) = False, CLng(mySqlReader(0)), 0) ' record-ID in de database
                 Dim s_string As String = If(IsDBNull(mySqlReader(1)) = False, mySqlReader(1), "") ' de naam van het spel
-                If l_id <> 0 Or s_string = "" Then
+                If l_id <> 0 And s_string <> "" Then
                     cb_spel.Items.Add(New list_storeid(l_id, s_string, 0, 0))
                 End If
             Loop
             mySqlReader.Close()
         Catch ex As Exception
+            If mySqlReader IsNot Nothing Then mySqlReader.Close()
             Console.WriteLine(Name + " " + ex.Message)
             MsgBox("cb_spel " + ex.Message)
         End Try
@@ -125,12 +126,13 @@ Public Class uo_identiteit
                 l_id = If(IsDBNull(mySqlReader(0)) = False, CLng(mySqlReader(0)), 0)
                 s_string = If(IsDBNull(mySqlReader(1)) = False, mySqlReader(1), "")
                 l_is_speler_mod = If(IsDBNull(mySqlReader(2)) = False, mySqlReader(2), 0)
-                If l_id <> 0 Or s_string = "" Then
+                If l_id <> 0 And s_string <> "" Then
                     cb_speler.Items.Add(New list_storeid(l_id, s_string, l_is_speler_mod, 0))
                 End If
             Loop
             mySqlReader.Close()
         Catch ex As Exception
+            If mySqlReader IsNot Nothing Then mySqlReader.Close()
             Console.WriteLine(Name + " " + ex.Message)
             MsgBox("cb_speler " + ex.Message)
         End Try
