@@ -12,7 +12,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J1_start_toont_venster_plaatje_en_serverpaneel()
+    Public Sub start_toont_venster_plaatje_en_serverpaneel()
         OpUI(Sub()
                  Dim frm As FRM_Matteke = start()
                  Assert.True(frm.Uo_gameplay1.pb_no_matteke_yet.Visible)
@@ -23,7 +23,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J2_verbinden_toont_de_groepen_en_de_poort_telt()
+    Public Sub verbinden_toont_de_groepen_en_de_poort_telt()
         Dim groep As Integer
         maak_groep(1, groep)
         OpUI(Sub()
@@ -45,7 +45,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J3_J4_groep_en_speler_kiezen_opent_de_tafel()
+    Public Sub groep_en_speler_kiezen_opent_de_tafel()
         Dim groep, andere As Integer
         Dim ids() As Integer = maak_groep(2, groep)
         maak_groep(1, andere)
@@ -81,7 +81,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J5_tafel_volgen_namen_plaats_hand_en_beurt()
+    Public Sub tafel_volgen_namen_plaats_hand_en_beurt()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(4, 2, ids, groep)
@@ -113,7 +113,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J6_kaart_spelen_en_terugnemen()
+    Public Sub kaart_spelen_en_terugnemen()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(4, 1, ids, groep)
@@ -139,7 +139,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J7_hand_open_op_tafel_gooien_en_terugnemen()
+    Public Sub hand_open_op_tafel_gooien_en_terugnemen()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(4, 3, ids, groep)
@@ -159,7 +159,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J8_troef_omdraaien()
+    Public Sub troef_omdraaien()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(4, 1, ids, groep)
@@ -174,7 +174,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J9_pisser_bekijkt_de_kaarten_van_een_speler()
+    Public Sub pisser_bekijkt_de_kaarten_van_een_speler()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(5, 5, ids, groep)
@@ -189,7 +189,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J10_stemmen_voor_de_slag_en_wie_uitkomt()
+    Public Sub stemmen_voor_de_slag_en_wie_uitkomt()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(4, 1, ids, groep)
@@ -223,7 +223,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J11_spelerslijst_en_wie_moet_uitkomen()
+    Public Sub spelerslijst_en_wie_moet_uitkomen()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(5, 1, ids, groep)
@@ -242,7 +242,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J12_volgorde_afpakken_en_delen()
+    Public Sub volgorde_afpakken_en_delen()
         Dim groep As Integer
         Dim ids() As Integer = maak_groep(5, groep)
         OpUI(Sub()
@@ -282,7 +282,7 @@ Public Class Tafel
     End Sub
 
     <Fact>
-    Public Sub J13_groepsinstellingen_volgen_de_database()
+    Public Sub groepsinstellingen_volgen_de_database()
         OpUI(Sub()
                  Dim ids() As Integer = Nothing, groep As Integer
                  Dim frm As FRM_Matteke = gedeelde_tafel(4, 1, ids, groep)
