@@ -128,7 +128,7 @@ Public Class uo_gameplay
 
     Public Sub icon_centen_aangepast(ByVal id_icon_centen As Long)
         ' As the dirty mat: any nonzero id shows the cent icon.
-        Uo_identiteit1.Uo_heartbeat1.Uo_mijn_hand1.PictureBox14.Visible = id_icon_centen <> 0
+        Uo_identiteit1.Uo_heartbeat1.Uo_mijn_hand1.pb_icon_centen.Visible = id_icon_centen <> 0
     End Sub
 
     Public Sub auto_afrik_changed(ByVal i_auto_afrik As Boolean)

@@ -24,7 +24,7 @@ Partial Class uo_mijn_hand
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.NumericUpDown1 = New System.Windows.Forms.NumericUpDown()
-        Me.PictureBox14 = New System.Windows.Forms.PictureBox()
+        Me.pb_icon_centen = New System.Windows.Forms.PictureBox()
         Me.pb_kaart13 = New System.Windows.Forms.PictureBox()
         Me.pb_kaart9 = New System.Windows.Forms.PictureBox()
         Me.pb_kaart11 = New System.Windows.Forms.PictureBox()
@@ -46,7 +46,7 @@ Partial Class uo_mijn_hand
         Me.rb_kaarten_op_tafel_hand = New System.Windows.Forms.RadioButton()
         Me.bt_gooi_kaarten_op_tafel = New System.Windows.Forms.Button()
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.pb_icon_centen, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb_kaart13, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb_kaart9, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.pb_kaart11, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -70,18 +70,18 @@ Partial Class uo_mijn_hand
         Me.NumericUpDown1.TabIndex = 33
         Me.NumericUpDown1.Visible = False
         '
-        'PictureBox14
+        'pb_icon_centen
         '
-        Me.PictureBox14.ErrorImage = Nothing
-        Me.PictureBox14.Image = My.Resources.Resources._5cent
-        Me.PictureBox14.InitialImage = My.Resources.Resources._5cent2
-        Me.PictureBox14.Location = New System.Drawing.Point(866, 126)
-        Me.PictureBox14.Name = "PictureBox14"
-        Me.PictureBox14.Size = New System.Drawing.Size(49, 43)
-        Me.PictureBox14.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
-        Me.PictureBox14.TabIndex = 32
-        Me.PictureBox14.TabStop = False
-        Me.PictureBox14.Visible = False
+        Me.pb_icon_centen.ErrorImage = Nothing
+        Me.pb_icon_centen.Image = My.Resources.Resources._5cent
+        Me.pb_icon_centen.InitialImage = My.Resources.Resources._5cent2
+        Me.pb_icon_centen.Location = New System.Drawing.Point(866, 126)
+        Me.pb_icon_centen.Name = "pb_icon_centen"
+        Me.pb_icon_centen.Size = New System.Drawing.Size(49, 43)
+        Me.pb_icon_centen.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.pb_icon_centen.TabIndex = 32
+        Me.pb_icon_centen.TabStop = False
+        Me.pb_icon_centen.Visible = False
         '
         'pb_kaart13
         '
@@ -314,7 +314,7 @@ Partial Class uo_mijn_hand
         Me.Controls.Add(Me.lb_color_aan_zet)
         Me.Controls.Add(Me.lb_color_niet_aan_zet)
         Me.Controls.Add(Me.NumericUpDown1)
-        Me.Controls.Add(Me.PictureBox14)
+        Me.Controls.Add(Me.pb_icon_centen)
         Me.Controls.Add(Me.pb_kaart13)
         Me.Controls.Add(Me.pb_kaart9)
         Me.Controls.Add(Me.pb_kaart11)
@@ -331,7 +331,7 @@ Partial Class uo_mijn_hand
         Me.Name = "uo_mijn_hand"
         Me.Size = New System.Drawing.Size(1139, 469)
         CType(Me.NumericUpDown1, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.PictureBox14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.pb_icon_centen, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb_kaart13, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb_kaart9, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pb_kaart11, System.ComponentModel.ISupportInitialize).EndInit()
@@ -350,7 +350,7 @@ Partial Class uo_mijn_hand
 
     End Sub
     Friend WithEvents NumericUpDown1 As NumericUpDown
-    Friend WithEvents PictureBox14 As PictureBox
+    Friend WithEvents pb_icon_centen As PictureBox
     Friend WithEvents pb_kaart13 As PictureBox
     Friend WithEvents pb_kaart9 As PictureBox
     Friend WithEvents pb_kaart11 As PictureBox

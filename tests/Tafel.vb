@@ -291,7 +291,7 @@ Public Class Tafel
                  Dim hand As uo_mijn_hand = hartslag.Uo_mijn_hand1
                  Dim eerste As Integer = kaarten_van(groep, ids(0)).Min()
                  uitvoeren("UPDATE game_party SET vuil_matteke = 1, icon_centen = 1, laatste_kaart_op_tafel_omdraaien = 1, tafel_plakt = 1, sorteer_hand_automatisch = 1 WHERE id_game_party = @g", "@g", groep)
-                 wacht(Function() mat.is_vuil_matteke And hand.PictureBox14.Visible And hand.b_tafel_plakt And hartslag.b_auto_afrik_open And hartslag.b_auto_sort_hand, 15)
+                 wacht(Function() mat.is_vuil_matteke And hand.pb_icon_centen.Visible And hand.b_tafel_plakt And hartslag.b_auto_afrik_open And hartslag.b_auto_sort_hand, 15)
                  ' The trump shows face up and my hand is sorted.
                  wacht(Function() "YES".Equals(mat.Afrik_player_D.Tag) And CInt(hand.pb_kaart1.Tag.Nummer) = eerste)
                  ' The table sticks: a card on the table cannot be taken back.
@@ -300,7 +300,7 @@ Public Class Tafel
                  dubbelklik(hand.pb_kaart1)
                  Assert.Equal(1L, waarde("SELECT op_tafel FROM game_party_deck WHERE fk_game_party = @g AND fk_kaart = @k", "@g", groep, "@k", eerste))
                  uitvoeren("UPDATE game_party SET vuil_matteke = 0, icon_centen = 0, tafel_plakt = 0 WHERE id_game_party = @g", "@g", groep)
-                 wacht(Function() Not mat.is_vuil_matteke And Not hand.PictureBox14.Visible And Not hand.b_tafel_plakt, 15)
+                 wacht(Function() Not mat.is_vuil_matteke And Not hand.pb_icon_centen.Visible And Not hand.b_tafel_plakt, 15)
              End Sub)
     End Sub
 End Class
