@@ -87,7 +87,7 @@ Public Class class_MySQL_Connection
     ''' means every connection is open. The ssh, keyboard-interactive and PSK parameters are not
     ''' read here.
     ''' </summary>
-    Public Shared Function connect_db(connectstring6 As String,
+    Public Shared Function connect_db(connectstring As String,
                                       l_is_secure As Boolean,
                                       mysql_user As String,
                                       mysql_pass As String,
@@ -118,7 +118,7 @@ Public Class class_MySQL_Connection
             ' START   Try to open the RW connection to DB
             ''''''''''''''''''''''''''''''''''''''''''''''''
 
-            global_mysql_connection_RW.ConnectionString = connectstring6
+            global_mysql_connection_RW.ConnectionString = connectstring
             global_mysql_connection_RW.Open()
 
             If global_mysql_connection_RW_ALT.State = ConnectionState.Open Then
@@ -129,7 +129,7 @@ Public Class class_MySQL_Connection
             ' START   Try to open the RW connection to DB
             ''''''''''''''''''''''''''''''''''''''''''''''''
 
-            global_mysql_connection_RW_ALT.ConnectionString = connectstring6
+            global_mysql_connection_RW_ALT.ConnectionString = connectstring
             global_mysql_connection_RW_ALT.Open()
 
 
@@ -141,7 +141,7 @@ Public Class class_MySQL_Connection
             ' START   Try to open the RW connection to DB
             ''''''''''''''''''''''''''''''''''''''''''''''''
 
-            global_mysql_connection_RW_ALT_1.ConnectionString = connectstring6
+            global_mysql_connection_RW_ALT_1.ConnectionString = connectstring
             global_mysql_connection_RW_ALT_1.Open()
             ''''''''''''''''''''''''''''''''''''''''''''''''
             ' END     ALT Try to open the RW connection to DB
@@ -152,21 +152,21 @@ Public Class class_MySQL_Connection
                 global_mysql_connection_RW_DATASET.Close()
             End If
 
-            global_mysql_connection_RW_DATASET.ConnectionString = connectstring6
+            global_mysql_connection_RW_DATASET.ConnectionString = connectstring
             global_mysql_connection_RW_DATASET.Open()
 
             If global_mysql_connection_RW_DEBUG.State = ConnectionState.Open Then
                 global_mysql_connection_RW_DEBUG.Close()
             End If
 
-            global_mysql_connection_RW_DEBUG.ConnectionString = connectstring6
+            global_mysql_connection_RW_DEBUG.ConnectionString = connectstring
             global_mysql_connection_RW_DEBUG.Open()
 
             If global_mysql_connection_RW_HEARTBEAT.State = ConnectionState.Open Then
                 global_mysql_connection_RW_HEARTBEAT.Close()
             End If
 
-            global_mysql_connection_RW_HEARTBEAT.ConnectionString = connectstring6
+            global_mysql_connection_RW_HEARTBEAT.ConnectionString = connectstring
             global_mysql_connection_RW_HEARTBEAT.Open()
 
 
