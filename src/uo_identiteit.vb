@@ -156,8 +156,8 @@ Public Class uo_identiteit
                     FRM_Matteke.Uo_gameplay1.s_spelernaam = p_speler_naam
                     FRM_Matteke.Uo_gameplay1.l_is_speler_mod = 0
                 Else
-                    If functies.sql_tabel(class_MySQL_Connection.global_mysql_connection_RW, "SELECT id_players FROM players WHERE id_players = @id AND paswoord = SHA2(@paswoord, 256)",
-                                          "@id", cb_speler.Items(cb_speler.SelectedIndex).nummer, "@paswoord", txt_paswoord.Text).Rows.Count = 0 Then
+                    If sql_tabel(class_MySQL_Connection.global_mysql_connection_RW, "SELECT id_players FROM players WHERE id_players = @id AND paswoord = SHA2(@paswoord, 256)",
+                                 "@id", cb_speler.Items(cb_speler.SelectedIndex).nummer, "@paswoord", txt_paswoord.Text).Rows.Count = 0 Then
                         MsgBox("Verkeerd paswoord")
                         ' Back to the dummy entry, so the player can be chosen again once the password is typed.
                         cb_speler_is_initialising = True
